@@ -38,7 +38,7 @@ Partial Friend Class frmMMMain
 		'validate password
 		If PWD = "NONE" Then
 		Else
-			If ValidPWD("M3D2", PWD) Then
+			If ValidPWD(ExecName, ExecID) Then
 				Upgrd = True
 			End If
 		End If

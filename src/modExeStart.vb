@@ -19,6 +19,28 @@ Module modExeStart
 		ValidPWD = B
 	End Function
 	
+	Function Upgrade(ByRef ProgName As String, ByRef ProgID As String) As Boolean
+		' ask for the registered e-mail and password; save them if they are good ...
+		Dim password As String, user As String
+		Dim B As Boolean = False
+		
+		user = InputBox("Registered E-Mail Address", "Upgrade")
+		If user = "" Then
+		Else
+			password = InputBox("Password", "Upgrade")
+			If password = "" Then
+			ElseIf InStr(user, "@") > 0 AndAlso GoodPWD(user, ProgID, password) Then
+				SaveSetting(ProgName, "Startup", "User", user)
+				SaveSetting(ProgName, "Startup", "Password", password)
+				B = True
+			Else
+				MsgBox("Registration NOT Valid", MsgBoxStyle.OKOnly, "Upgrade " & "ERROR")
+			End If
+		End If
+		
+		Upgrade = B
+	End Function
+	
 	Function GoodPWD(ByRef EMail As String, ByRef ProgID As String, ByRef Password As String) As Boolean
 		Dim X, Y, Z, T, A As Object
 		Dim V As String
