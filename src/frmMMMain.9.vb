@@ -259,8 +259,9 @@ Partial Friend Class frmMMMain
 
 			If RowFlag < MatS Then
 				If Matrix(RowFlag + 1, RowFlag + 1) = 0 Then
-					For J = RowFlag + 1 To MatS
+					For J = 1 To MatS
 						Matrix(RowFlag + 1, J) = Matrix(RowFlag + 1, J) + Matrix(RowFlag + 2, J)
+						toT(RowFlag + 1, J) = toT(RowFlag + 1, J) + toT(RowFlag + 2, J)
 					Next
 				End If
 			End If
@@ -311,6 +312,12 @@ Partial Friend Class frmMMMain
 		Dim ST As MsgBoxResult
 
 		If MatS = 2 Then
+			' Solving reduces Matrix, so the entries are read again from the boxes.
+			For I = 1 To 2
+				For J = 1 To 2
+					Matrix(I, J) = CDbl(txtMat(10 * I + J).Text)
+				Next J
+			Next I
 			' 2-D array/matrix
 			If optMat(0).Checked Then
 				txtMinMat(11).Text = CStr(Matrix(2, 2))
@@ -327,6 +334,9 @@ Partial Friend Class frmMMMain
 		Else
 			' So, Case Statement Can Not Be USED, Since M-MAX Can Change At Run_Time
 			' do Matrix
+			For J = 1 To MatS
+				txtDetCol(J).Text = ""
+			Next J
 			ColFlag = 0
 			' Expands the determinant along each row ColFlag in turn; every row gives the same
 			' value, so whichever row finishes last supplies the result.
@@ -374,8 +384,7 @@ Partial Friend Class frmMMMain
 				Loop While I < MatS
 				txtDetRow(ColFlag).Text = CStr(LastPart)
 				For J = 1 To MatS
-					' Column totals build up over the outer loop, which is why Init has to blank
-					' txtDetCol before each run.
+					' Column totals build up over the outer loop, from the blanks set before it.
 					txtDetCol(J).Text = CStr(Val(txtDetCol(J).Text) + Val(txtMinMat(10 * ColFlag + J).Text))
 				Next J
 			Loop While ColFlag < MatS
