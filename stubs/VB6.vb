@@ -6,7 +6,7 @@ Imports System.Windows.Forms
 Namespace Microsoft.VisualBasic.Compatibility.VB6
 
 	Public Module Support
-		Public Function Format(ByVal Expression As Object, Optional ByVal Style As String = "") As String
+		Public Function Format(ByVal Expression As Object, ByVal Style As String) As String
 			Return Strings.Format(Expression, Style)
 		End Function
 	End Module
@@ -34,10 +34,7 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
 		End Sub
 
 		Public Function GetIndex(ByVal Ctl As T) As Short
-			For Each Pair As KeyValuePair(Of Short, T) In Items
-				If Pair.Value Is Ctl Then Return Pair.Key
-			Next
-			Return -1
+			Return Items.First(Function(Pair) Pair.Value Is Ctl).Key
 		End Function
 
 		Default Public ReadOnly Property Item(ByVal Index As Short) As T

@@ -48,21 +48,12 @@ Friend Module Driver
 
 	' The values an N x N grid of boxes shows, as "0 0 1 / -2 1 3 / 3 -1 -5".
 	Function Grid(ByVal Boxes As TextBoxArray, ByVal N As Short) As String
-		Dim Rows As New List(Of String)
-		For I As Short = 1 To N
-			Dim Offset As Short = 10 * I
-			Rows.Add(Row(Function(J) Boxes(Offset + J), N))
-		Next
-		Return String.Join(" / ", Rows)
+		Return String.Join(" / ", Enumerable.Range(1, N).Select(Function(I) Row(Boxes, N, 10 * I)))
 	End Function
 
-	' The values of a row of N boxes, as "-1 0 1".
-	Function Row(ByVal Boxes As TextBoxArray, ByVal N As Short) As String
-		Return Row(Function(J) Boxes(J), N)
-	End Function
-
-	Private Function Row(ByVal Box As Func(Of Short, TextBox), ByVal N As Short) As String
-		Return String.Join(" ", Enumerable.Range(1, N).Select(Function(J) CStr(Val(Box(CShort(J)).Text))))
+	' The values of a row of N boxes, as "-1 0 1"; in a grid, Offset is ten times the row.
+	Function Row(ByVal Boxes As TextBoxArray, ByVal N As Short, Optional ByVal Offset As Integer = 0) As String
+		Return String.Join(" ", Enumerable.Range(1, N).Select(Function(J) CStr(Val(Boxes(CShort(Offset + J)).Text))))
 	End Function
 
 	' The answer that presses an InputBox's Cancel.
