@@ -234,6 +234,16 @@ Partial Friend Class frmMMMain
 		' set up solvable Matrix
 		' operate on each ROW
 		For RowFlag = 1 To MatS
+			' A zero pivot takes in the first row below whose entry in its column is not zero; the
+			' rows below are zero in the columns already done, so those stay zero.
+			For I = RowFlag + 1 To MatS
+				If Matrix(RowFlag, RowFlag) = 0 And Matrix(I, RowFlag) <> 0 Then
+					For J = 1 To MatS
+						Matrix(RowFlag, J) = Matrix(RowFlag, J) + Matrix(I, J)
+						toT(RowFlag, J) = toT(RowFlag, J) + toT(I, J)
+					Next
+				End If
+			Next I
 			For I = 1 To MatS
 				' Scales every row with a nonzero entry in the pivot column so that entry equals
 				' the pivot; for a pivot of 2 and an entry of 4, Piv is 0.5.
@@ -256,15 +266,6 @@ Partial Friend Class frmMMMain
 					End If
 				End If
 			Next I
-
-			If RowFlag < MatS Then
-				If Matrix(RowFlag + 1, RowFlag + 1) = 0 Then
-					For J = 1 To MatS
-						Matrix(RowFlag + 1, J) = Matrix(RowFlag + 1, J) + Matrix(RowFlag + 2, J)
-						toT(RowFlag + 1, J) = toT(RowFlag + 1, J) + toT(RowFlag + 2, J)
-					Next
-				End If
-			End If
 		Next RowFlag
 
 

@@ -62,6 +62,11 @@ Public Class SolverTests
 			Assert.Equal("-1", F.txtDeterminant.Text)
 			Assert.Equal("0 1 -1 / 1 -1 1 / -1 1 0", Grid(F.txtIM, 3))
 			Assert.Equal("-1 2 1", Row(F.txtSol, 3))
+			' A zero in the first and in the last pivot, repaired by a row further down.
+			Solve(F, "0 1 0 / 0 0 1 / 1 0 0", "1 2 3")
+			Assert.Equal("1", F.txtDeterminant.Text)
+			Assert.Equal("0 0 1 / 1 0 0 / 0 1 0", Grid(F.txtIM, 3))
+			Assert.Equal("3 1 2", Row(F.txtSol, 3))
 		End Using
 	End Sub
 
