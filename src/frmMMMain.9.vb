@@ -214,7 +214,7 @@ Partial Friend Class frmMMMain
 		For I = 1 To MatS
 			For J = 1 To MatS
 				T = 10 * I + J
-				Matrix(I, J) = CDbl(txtMat(T).Text)
+				Matrix(I, J) = Val(txtMat(T).Text)
 				If I = J Then toT(I, J) = 1 Else toT(I, J) = 0
 			Next J
 		Next I
@@ -316,7 +316,7 @@ Partial Friend Class frmMMMain
 			' Solving reduces Matrix, so the entries are read again from the boxes.
 			For I = 1 To 2
 				For J = 1 To 2
-					Matrix(I, J) = CDbl(txtMat(10 * I + J).Text)
+					Matrix(I, J) = Val(txtMat(10 * I + J).Text)
 				Next J
 			Next I
 			' 2-D array/matrix
@@ -355,7 +355,7 @@ Partial Friend Class frmMMMain
 							' 1,2,4.
 							If R < ColFlag Then I1 = R Else I1 = R + 1
 							If C < I Then J1 = C Else J1 = C + 1
-							DMat(R, C) = CDbl(txtMat(10 * I1 + J1).Text)
+							DMat(R, C) = Val(txtMat(10 * I1 + J1).Text)
 						Next C
 					Next R
 					If MatS = 3 Then

@@ -30,7 +30,8 @@ Public Class SolverTests
 	<Fact>
 	Public Sub SolveFillsDeterminantsTotalsInverseAndSolution()
 		Using F As frmMMMain = Start()
-			Solve(F, "2 1 1 / 1 3 2 / 1 0 0", "4 5 6")
+			' The last entry is left blank: it reads as 0.
+			Solve(F, "2 1 1 / 1 3 2 / 1 0", "4 5 6")
 			Assert.Equal("-1", F.txtDeterminant.Text)
 			Assert.Equal("0 -2 -3 / 0 -1 -1 / -1 3 5", Grid(F.txtMinMat, 3))
 			Assert.Equal("-1 -1 -1", Row(F.txtDetRow, 3))
