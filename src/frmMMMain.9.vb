@@ -90,8 +90,9 @@ Partial Friend Class frmMMMain
 	Private Sub txtMatSize_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtMatSize.Leave
 		Dim STt As MsgBoxResult
 
-		' And does not short-circuit, so CShort runs even once upgraded; text that is not a number
-		' throws.
+		' Text that is not a number puts the current size back. And does not short-circuit, so
+		' CShort runs even once upgraded.
+		If Not IsNumeric(txtMatSize.Text) Then txtMatSize.Text = CStr(MatS)
 		If Not Upgrd And CShort(txtMatSize.Text) > 3 Then
 			STt = MsgBox("Upgrade required for Matrix Size " & ">" & "3", MsgBoxStyle.OKOnly, "Upgrade " & "ERROR")
 			txtMatSize.Text = CStr(3)

@@ -24,6 +24,10 @@ Public Class SolverTests
 			Assert.False(F._txtY_3.Visible)
 			Assert.False(F._txtSol_3.Visible)
 			Assert.Equal(128, F._txtSol_1.Top)
+			' A size that is no number puts the current size back.
+			SetSize(F, "")
+			Assert.Equal("2", F.txtMatSize.Text)
+			Assert.True(F._txtMat_22.Visible)
 		End Using
 	End Sub
 
