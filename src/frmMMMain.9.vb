@@ -96,11 +96,13 @@ Partial Friend Class frmMMMain
 		If Not Upgrd And CShort(txtMatSize.Text) > 3 Then
 			STt = MsgBox("Upgrade required for Matrix Size " & ">" & "3", MsgBoxStyle.OKOnly, "Upgrade " & "ERROR")
 			txtMatSize.Text = CStr(3)
+			If MatS <> 3 Then MatResize()
 		Else
 			' Six is the ceiling because the control arrays hold only 6×6 inputs.
 			If CShort(txtMatSize.Text) > 6 Then
 				STt = MsgBox("Larger than " & "Maximum Matrix Dimension of 6", MsgBoxStyle.OKOnly, "Matrix Dimension " & "ERROR")
 				txtMatSize.Text = CStr(6)
+				If MatS <> 6 Then MatResize()
 			Else
 				If MatS <> CShort(txtMatSize.Text) Then MatResize()
 			End If
