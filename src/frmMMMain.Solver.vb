@@ -307,7 +307,7 @@ Partial Friend Class frmMMMain
 		Dim R As Short
 		Dim C As Short
 		Dim DMat(MatS - 1, MatS - 1) As Double
-		Dim ColFlag As Short
+		Dim RowFlag As Short
 		Dim LastPart As Double
 		Dim Part As Double
 		Dim Term As Double
@@ -341,22 +341,22 @@ Partial Friend Class frmMMMain
 			For J = 1 To MatS
 				txtDetCol(J).Text = ""
 			Next J
-			ColFlag = 0
-			' Expands the determinant along each row ColFlag in turn; every row gives the same
+			RowFlag = 0
+			' Expands the determinant along each row RowFlag in turn; every row gives the same
 			' value, so whichever row finishes last supplies the result.
 			Do
-				ColFlag = ColFlag + 1
+				RowFlag = RowFlag + 1
 				LastPart = 0
 				I = 0
 				Do
 					I = I + 1
-					T = 10 * ColFlag + I
+					T = 10 * RowFlag + I
 					For R = 1 To MatS - 1
 						For C = 1 To MatS - 1
-							' Builds the minor by skipping row ColFlag and column I; for size 4,
+							' Builds the minor by skipping row RowFlag and column I; for size 4,
 							' row 2 and column 3, DMat rows come from rows 1,3,4 and columns from
 							' 1,2,4.
-							If R < ColFlag Then I1 = R Else I1 = R + 1
+							If R < RowFlag Then I1 = R Else I1 = R + 1
 							If C < I Then J1 = C Else J1 = C + 1
 							DMat(R, C) = Val(txtMat(10 * I1 + J1).Text)
 						Next C
@@ -376,7 +376,7 @@ Partial Friend Class frmMMMain
 					End If
 					' The sign is +1 when row plus column is even, so position 1,1 is positive and
 					' 1,2 is negative.
-					Term = Part * Val(txtMat(10 * ColFlag + I).Text) * CShort(IIf(((ColFlag + I) Mod 2) = 0, 1, -1))
+					Term = Part * Val(txtMat(10 * RowFlag + I).Text) * CShort(IIf(((RowFlag + I) Mod 2) = 0, 1, -1))
 					LastPart += Term
 					' Index 0 shows the bare minor; the other option shows the minor already
 					' multiplied by its entry and sign.
@@ -386,12 +386,12 @@ Partial Friend Class frmMMMain
 						txtMinMat(T).Text = CStr(Term)
 					End If
 				Loop While I < MatS
-				txtDetRow(ColFlag).Text = CStr(LastPart)
+				txtDetRow(RowFlag).Text = CStr(LastPart)
 				For J = 1 To MatS
 					' Column totals build up over the outer loop, from the blanks set before it.
-					txtDetCol(J).Text = CStr(Val(txtDetCol(J).Text) + Val(txtMinMat(10 * ColFlag + J).Text))
+					txtDetCol(J).Text = CStr(Val(txtDetCol(J).Text) + Val(txtMinMat(10 * RowFlag + J).Text))
 				Next J
-			Loop While ColFlag < MatS
+			Loop While RowFlag < MatS
 			Dtrmnt = LastPart
 		End If
 	End Sub
