@@ -208,7 +208,7 @@ Partial Friend Class frmMMMain
 		Dim Ans As Double
 		Dim DetMat As Double
 
-		Dim toT(MatS, MatS) As Double
+		Dim InvMat(MatS, MatS) As Double
 
 		' Clears earlier results and reallocates Matrix before the inputs are read into it.
 		Init()
@@ -218,7 +218,7 @@ Partial Friend Class frmMMMain
 			For J = 1 To MatS
 				T = 10 * I + J
 				Matrix(I, J) = Val(txtMat(T).Text)
-				If I = J Then toT(I, J) = 1 Else toT(I, J) = 0
+				If I = J Then InvMat(I, J) = 1 Else InvMat(I, J) = 0
 			Next J
 		Next I
 
@@ -243,7 +243,7 @@ Partial Friend Class frmMMMain
 				If Matrix(RowFlag, RowFlag) = 0 And Matrix(I, RowFlag) <> 0 Then
 					For J = 1 To MatS
 						Matrix(RowFlag, J) = Matrix(RowFlag, J) + Matrix(I, J)
-						toT(RowFlag, J) = toT(RowFlag, J) + toT(I, J)
+						InvMat(RowFlag, J) = InvMat(RowFlag, J) + InvMat(I, J)
 					Next
 				End If
 			Next I
@@ -253,7 +253,7 @@ Partial Friend Class frmMMMain
 				If I = RowFlag Or Matrix(I, RowFlag) = 0 Then Piv = 1 Else Piv = Matrix(RowFlag, RowFlag) / Matrix(I, RowFlag)
 				For J = 1 To MatS
 					Matrix(I, J) = Matrix(I, J) * Piv
-					toT(I, J) = toT(I, J) * Piv
+					InvMat(I, J) = InvMat(I, J) * Piv
 				Next
 			Next
 			For I = 1 To MatS
@@ -261,10 +261,10 @@ Partial Friend Class frmMMMain
 					If Matrix(I, RowFlag) <> 0 Then
 						For J = 1 To MatS
 							' Subtracting the scaled pivot row zeroes the pivot column in this
-							' row; toT receives the same operations so that it turns into the
+							' row; InvMat receives the same operations so that it turns into the
 							' inverse.
 							Matrix(I, J) = Matrix(I, J) - Matrix(RowFlag, J)
-							toT(I, J) = toT(I, J) - toT(RowFlag, J)
+							InvMat(I, J) = InvMat(I, J) - InvMat(RowFlag, J)
 						Next J
 					End If
 				End If
@@ -275,12 +275,12 @@ Partial Friend Class frmMMMain
 		' inverse function =
 		For I = 1 To MatS
 			' Dividing each row by its diagonal entry reduces the diagonal to 1, leaving the
-			' inverse in toT.
+			' inverse in InvMat.
 			Dum = 1 / Matrix(I, I)
 			For J = 1 To MatS
 				T = 10 * I + J
-				toT(I, J) = toT(I, J) * Dum
-				txtIM(T).Text = VB6.Format(toT(I, J), "###.000")
+				InvMat(I, J) = InvMat(I, J) * Dum
+				txtIM(T).Text = VB6.Format(InvMat(I, J), "###.000")
 			Next J
 		Next I
 
@@ -290,7 +290,7 @@ Partial Friend Class frmMMMain
 
 
 			For J = 1 To MatS
-				Ans += Val(txtY(J).Text) * toT(I, J)
+				Ans += Val(txtY(J).Text) * InvMat(I, J)
 			Next J
 			' Snaps results lying within 1e-6 of a whole number, so 2.9999997 is shown as 3.
 			If Math.Abs(Ans - Math.Round(Ans)) < 0.000001 Then Ans = Math.Round(Ans)
