@@ -51,7 +51,7 @@ Partial Friend Class frmMMMain
 		' Once upgraded, the button stays hidden; FormInit also returns the size to 3.
 		If Upgrd Then cmdUpgrd.Visible = False
 
-		txtMatSize.Text = CStr(3)
+		txtMatSize.Text = "3"
 		MatResize()
 	End Sub
 
@@ -88,20 +88,18 @@ Partial Friend Class frmMMMain
 	End Sub
 
 	Private Sub txtMatSize_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtMatSize.Leave
-		Dim STt As MsgBoxResult
-
 		' Text that is not a number puts the current size back. And does not short-circuit, so
 		' CShort runs even once upgraded.
 		If Not IsNumeric(txtMatSize.Text) Then txtMatSize.Text = CStr(MatS)
 		If Not Upgrd And CShort(txtMatSize.Text) > 3 Then
-			STt = MsgBox("Upgrade required for Matrix Size " & ">" & "3", MsgBoxStyle.OKOnly, "Upgrade " & "ERROR")
-			txtMatSize.Text = CStr(3)
+			MsgBox("Upgrade required for Matrix Size " & ">" & "3", MsgBoxStyle.OKOnly, "Upgrade " & "ERROR")
+			txtMatSize.Text = "3"
 			If MatS <> 3 Then MatResize()
 		Else
 			' Six is the ceiling because the control arrays hold only 6×6 inputs.
 			If CShort(txtMatSize.Text) > 6 Then
-				STt = MsgBox("Larger than " & "Maximum Matrix Dimension of 6", MsgBoxStyle.OKOnly, "Matrix Dimension " & "ERROR")
-				txtMatSize.Text = CStr(6)
+				MsgBox("Larger than " & "Maximum Matrix Dimension of 6", MsgBoxStyle.OKOnly, "Matrix Dimension " & "ERROR")
+				txtMatSize.Text = "6"
 				If MatS <> 6 Then MatResize()
 			Else
 				If MatS <> CShort(txtMatSize.Text) Then MatResize()
@@ -183,7 +181,7 @@ Partial Friend Class frmMMMain
 			For J = 1 To MatS
 				IJ = 10 * I + J
 				' Resets the inverse display to the identity matrix.
-				If J = I Then txtIM(IJ).Text = CStr(1) Else txtIM(IJ).Text = CStr(0)
+				If J = I Then txtIM(IJ).Text = "1" Else txtIM(IJ).Text = "0"
 				txtMinMat(IJ).Text = ""
 			Next J
 			txtSol(I).Text = ""
@@ -201,7 +199,6 @@ Partial Friend Class frmMMMain
 		Dim J As Short
 		Dim I As Short
 		Dim T As Short
-		Dim ST As MsgBoxResult
 		Dim Dum As Double
 		Dim Piv As Double
 		Dim RowFlag As Short
@@ -230,7 +227,7 @@ Partial Friend Class frmMMMain
 
 		' If DetMat = 0 then might have division by Zero 
 		If DetMat = 0 Then
-			ST = MsgBox("Inverse Matrix NOT Solvable, Check for Proportionate" & " ROWS", MsgBoxStyle.OKOnly, "ZERO Determinant")
+			MsgBox("Inverse Matrix NOT Solvable, Check for Proportionate" & " ROWS", MsgBoxStyle.OKOnly, "ZERO Determinant")
 			Exit Sub
 		End If
 
@@ -313,7 +310,6 @@ Partial Friend Class frmMMMain
 		Dim Term As Double
 		Dim I1 As Short
 		Dim J1 As Short
-		Dim ST As MsgBoxResult
 
 		If MatS = 2 Then
 			' Solving reduces Matrix, so the entries are read again from the boxes.
@@ -371,7 +367,7 @@ Partial Friend Class frmMMMain
 						Part = Deter55(DMat)
 					Else
 						'Should Never Reach This
-						ST = MsgBox("Determinant Matrix ERROR", MsgBoxStyle.OKOnly, "Determinant ERROR")
+						MsgBox("Determinant Matrix ERROR", MsgBoxStyle.OKOnly, "Determinant ERROR")
 						Exit Sub
 					End If
 					' The sign is +1 when row plus column is even, so position 1,1 is positive and
@@ -400,8 +396,8 @@ Partial Friend Class frmMMMain
 		Dim Deter1 As Double
 		Dim Deter2 As Double
 
-		Deter1 = CDbl(DMat(1, 1)) * CDbl(DMat(2, 2))
-		Deter2 = CDbl(DMat(1, 2)) * CDbl(DMat(2, 1))
+		Deter1 = DMat(1, 1) * DMat(2, 2)
+		Deter2 = DMat(1, 2) * DMat(2, 1)
 		Deter22 = Deter1 - Deter2
 	End Function
 
@@ -413,12 +409,12 @@ Partial Friend Class frmMMMain
 		Dim Deter5 As Double
 		Dim Deter6 As Double
 
-		Deter1 = CDbl(DMat(1, 1)) * CDbl(DMat(2, 2)) * CDbl(DMat(3, 3))
-		Deter2 = CDbl(DMat(1, 2)) * CDbl(DMat(2, 3)) * CDbl(DMat(3, 1))
-		Deter3 = CDbl(DMat(1, 3)) * CDbl(DMat(2, 1)) * CDbl(DMat(3, 2))
-		Deter4 = CDbl(DMat(1, 1)) * CDbl(DMat(2, 3)) * CDbl(DMat(3, 2))
-		Deter5 = CDbl(DMat(1, 2)) * CDbl(DMat(2, 1)) * CDbl(DMat(3, 3))
-		Deter6 = CDbl(DMat(1, 3)) * CDbl(DMat(2, 2)) * CDbl(DMat(3, 1))
+		Deter1 = DMat(1, 1) * DMat(2, 2) * DMat(3, 3)
+		Deter2 = DMat(1, 2) * DMat(2, 3) * DMat(3, 1)
+		Deter3 = DMat(1, 3) * DMat(2, 1) * DMat(3, 2)
+		Deter4 = DMat(1, 1) * DMat(2, 3) * DMat(3, 2)
+		Deter5 = DMat(1, 2) * DMat(2, 1) * DMat(3, 3)
+		Deter6 = DMat(1, 3) * DMat(2, 2) * DMat(3, 1)
 		Deter33 = Deter1 + Deter2 + Deter3 - Deter4 - Deter5 - Deter6
 	End Function
 
