@@ -16,10 +16,6 @@ Partial Friend Class frmMMMain
     Public WithEvents _txtDetCol_1 As System.Windows.Forms.TextBox
     Public WithEvents _txtDetCol_6 As System.Windows.Forms.TextBox
     Public WithEvents txtDeterminant As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' The two digits after each prefix must stay unique within that prefix. Two fields with the
-    ''' same name in any part of this partial class will not compile.
-    ''' </summary>
     Public WithEvents _txtMinMat_66 As System.Windows.Forms.TextBox
     Public WithEvents _txtMinMat_65 As System.Windows.Forms.TextBox
     Public WithEvents _txtMinMat_64 As System.Windows.Forms.TextBox
@@ -57,10 +53,6 @@ Partial Friend Class frmMMMain
     Public WithEvents _txtMinMat_12 As System.Windows.Forms.TextBox
     Public WithEvents _txtMinMat_11 As System.Windows.Forms.TextBox
     Public WithEvents _txtMat_12 As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' These declarations merge with the other partial parts of frmMMMain, so a box declared here
-    ''' must not be declared again in another part.
-    ''' </summary>
     Public WithEvents _txtIM_44 As System.Windows.Forms.TextBox
     Public WithEvents _txtIM_45 As System.Windows.Forms.TextBox
     Public WithEvents _txtIM_46 As System.Windows.Forms.TextBox
